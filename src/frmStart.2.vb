@@ -1,0 +1,4 @@
+Partial Public Class frmStart
+    Inherits System.Windows.Forms.Form
+
+End Class
