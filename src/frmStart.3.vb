@@ -5,7 +5,7 @@ Imports System.Runtime.InteropServices
 Partial Public Class frmStart
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmStart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmStart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Text = Text & String.Format(" Version {0}.{1:00}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
         mStartTime = Now()
 
@@ -43,7 +43,7 @@ Partial Public Class frmStart
         SetByteToInReihe(0)
     End Sub
 
-    Private Sub frmStart_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmStart_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If Comm1.IsOpen Then
             Comm1.DiscardInBuffer()
             Comm1.Close()
@@ -126,8 +126,9 @@ Partial Public Class frmStart
         'Schnittstelle zuweisen
         Try
             With Comm1
-                ' Received bytes with a parity error are replaced by this value.
-                .ParityReplace = 59
+                ' Received bytes with a parity error are replaced by this value, where the runtime
+                ' implements it (Mono's SerialPort does not).
+                Try : .ParityReplace = 59 : Catch ex As NotImplementedException : End Try
                 .PortName = cboComPort.Text
                 .Parity = Ports.Parity.None
                 .DataBits = 8

@@ -75,7 +75,7 @@ Module modModbusCommon
         Dim CRCRek As String
 
         Try
-            StartTime = Timer ' Zeit des Timeouts starten
+            StartTime = DateAndTime.Timer ' Zeit des Timeouts starten
             Fehl = 1
             anzahl = 0
             MB_DataRec = ""
