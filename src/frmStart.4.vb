@@ -78,6 +78,7 @@ Partial Public Class frmStart
         Dim MBrec As String = lblReceive_Direct.Text
         If Len(MBrec) < 8 Then Exit Sub
         Dim str3 As String = Mid(MBrec, 7, 4)
+        lblStatus.Text = Val("&H" & str3)
         DeviceStatusShow(Val(str3))
     End Sub
     Public Sub ReadInput()
@@ -113,6 +114,8 @@ Partial Public Class frmStart
         ' The caption text doubles as the on/off state, so changing either caption string breaks
         ' the toggle.
         If btnZLesen.Text = "Cyclic reading" Then        'not reading yet, enable it
+            timeLeft = Ivall
+            timMonitor.Tag = Ivall
             timMonitor.Enabled = True
             timMonitor.Interval = 100
             btnZLesen.Text = "STOP"
@@ -129,6 +132,12 @@ Partial Public Class frmStart
         ' validated again on the next click.
         If timeLeft > 0 Then
             timeLeft -= 1
+            txtZykluszeit.Text = timeLeft
+        End If
+        ' When the count runs out, the readings of "1 x Lesen" run and the count starts again.
+        If timeLeft = 0 Then
+            btn1Lesen_Click(sender, e)
+            timeLeft = timMonitor.Tag
             txtZykluszeit.Text = timeLeft
         End If
     End Sub

@@ -67,17 +67,17 @@ Partial Public Class frmStart
         If ret = vbNo Then Exit Sub
         '+++++++++++++++++++++++++++++++++++++++
         sblMeldung.Text = "Uhrzeit stellen"
-        Dim TXD As String = "011000500002"
+        Dim TXD As String = "01100050000204"
         Dim ZeitHexLow As String
         ' lblHexSec is filled by UnixSeconds when the time is read, so the clock must be read
         ' before it can be set.
         ZeitHexLow = ClearSpace(lblHexSec.Text)
-        ' The low word goes first and the high word second; for example "5F5E1000" is sent as
-        ' "1000" then "5F5E".
+        ' The high word goes first and the low word second, as btnTimeRead reads them; for
+        ' example "5F5E1000" is sent as "5F5E" then "1000".
         Dim TXD_Time As String = Strings.Right(ZeitHexLow, 4)
         Dim TXD_Time2 As String = Strings.Left(ZeitHexLow, 4)
 
-        TXD = TXD & TXD_Time & TXD_Time2
+        TXD = TXD & TXD_Time2 & TXD_Time
         MB_SchreibLes(TXD)
     End Sub
 
@@ -156,7 +156,7 @@ Partial Public Class frmStart
         ' The lowest six bits of the 16-digit binary string drive the output panels.
         Dim ByteNow As Integer = BinToDez(Strings.Right(WorstE2, 6))
         SetByteToOutReihe(ByteNow)
-        Dim WorstE1 = Strings.Left(WorstE2, 10)
+        Dim WorstE1 = BinToDez(Strings.Left(WorstE2, 10))
         For i As Integer = 0 To 7
             If (WorstE1 And (CLng(2 ^ i))) > 0 Then
                 pnlWert(i).BackColor = Color.PaleGreen
@@ -339,10 +339,10 @@ Partial Public Class frmStart
             TXD = Strings.Right(TXD, Len(TXD) - Len(T1))
             T1 = T1 & vbLf & vbCr
             Print(mLogFileNr, T1)
-            Print(mLogFileNr, TXD)
+            PrintLine(mLogFileNr, TXD)
         Else
 
-            Print(mLogFileNr, TXD)
+            PrintLine(mLogFileNr, TXD)
         End If
     End Sub
 

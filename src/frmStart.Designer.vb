@@ -2907,7 +2907,7 @@ Partial Class frmStart
         Me.btnZLesen.Name = "btnZLesen"
         Me.btnZLesen.Size = New System.Drawing.Size(142, 72)
         Me.btnZLesen.TabIndex = 58
-        Me.btnZLesen.Text = "ZyklischLesen"
+        Me.btnZLesen.Text = "Cyclic reading"
         Me.btnZLesen.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.btnZLesen.UseVisualStyleBackColor = False
         '

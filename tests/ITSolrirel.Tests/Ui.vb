@@ -15,6 +15,8 @@ Public Module Ui
     ' The text of every message box shown, and the button that closes the next ones.
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.Yes
+    ' The file that the next open or save dialog is given.
+    Public DialogFile As String
     Private host As Control
 
     ' The default instance, loaded (its Load handler run) on the UI thread as the program shows it.
@@ -42,6 +44,18 @@ Public Module Ui
                     End Sub)
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
+
+    ' Waits, with the UI thread free to run its timers, until the condition holds there.
+    Public Function WaitFor(condition As Func(Of Boolean), seconds As Integer) As Boolean
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do
+            Dim ok As Boolean
+            Run(Sub() ok = condition())
+            If ok Then Return True
+            Thread.Sleep(100)
+        Loop While Now < until
+        Return False
+    End Function
 
     ' Runs the action on the UI thread and returns the messages it showed.
     Public Function Shown(action As Action) As List(Of String)
@@ -83,7 +97,20 @@ Public Module Ui
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Answer
+            ElseIf f.GetType().Name = "FileDialogForm" AndAlso f.Visible Then
+                Dim fields() As Control = Controls(f).ToArray()
+                fields.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = DialogFile
+                fields.OfType(Of Button).First(Function(b) b.Text.Contains("&Save") OrElse b.Text.Contains("&Open")).PerformClick()
             End If
         Next
     End Sub
+
+    Private Iterator Function Controls(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each grandChild As Control In Controls(child)
+                Yield grandChild
+            Next
+        Next
+    End Function
 End Module
