@@ -2013,7 +2013,7 @@ Partial Class frmStart
         Me.btnWriteNominal.TabIndex = 141
         Me.btnWriteNominal.Text = "Alle Sollwerte schreiben"
         Me.btnWriteNominal.UseVisualStyleBackColor = False
-        Me.btnWriteNominal.Visible = False
+        Me.btnWriteNominal.Visible = True
         '
         'gbDeviceStatus
         '

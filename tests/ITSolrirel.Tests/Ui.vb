@@ -18,6 +18,7 @@ Public Module Ui
     ' The file that the next open or save dialog is given.
     Public DialogFile As String
     Private host As Control
+    Private controller As Process
 
     ' The default instance, loaded (its Load handler run) on the UI thread as the program shows it.
     Public ReadOnly Property Main As IT_Solrirel.frmStart
@@ -67,8 +68,9 @@ Public Module Ui
     Private Sub Start()
         If host IsNot Nothing Then Return
         Dim slave As String = Path.Combine(AppContext.BaseDirectory, "ModbusSlave.exe")
-        ' The shell stops socat (and with it the slave) when this process, and so its pipe, ends.
-        Process.Start(New ProcessStartInfo("sh", "-c ""socat pty,raw,echo=0,link=" & Port & " 'EXEC:mono " & slave & " " &
+        ' The shell stops socat (and with it the slave) when this process, and so its pipe, ends;
+        ' the field keeps the pipe from being collected before.
+        controller = Process.Start(New ProcessStartInfo("sh", "-c ""socat pty,raw,echo=0,link=" & Port & " 'EXEC:mono " & slave & " " &
             StartValues & "' & read x; kill $!""") With {.UseShellExecute = False, .RedirectStandardInput = True})
         For i As Integer = 1 To 100
             If File.Exists(Port) Then Exit For
