@@ -384,12 +384,13 @@ Partial Public Class frmStart
     Private Sub btnInfo_Click(sender As Object, e As EventArgs) Handles btnInfo.Click
 
         frmAbout.Show()
-        ' The manual is opened by a relative name, so it has to be in the working directory.
-        System.Diagnostics.Process.Start("Kurzanleitung.pdf")
+        ' The manual is opened by a relative name, so it has to be in the working directory. Where
+        ' the runtime cannot open a document itself (Mono), xdg-open is asked to.
+        Try : System.Diagnostics.Process.Start("Kurzanleitung.pdf") : Catch ex As System.ComponentModel.Win32Exception : System.Diagnostics.Process.Start("xdg-open", "Kurzanleitung.pdf") : End Try
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles btnPDF.Click
-        System.Diagnostics.Process.Start("Kurzanleitung.PDF")
+        Try : System.Diagnostics.Process.Start("Kurzanleitung.PDF") : Catch ex As System.ComponentModel.Win32Exception : System.Diagnostics.Process.Start("xdg-open", "Kurzanleitung.PDF") : End Try
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnErrorTest.Click

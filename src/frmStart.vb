@@ -7,6 +7,18 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class frmStart
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list (its timers stop with the form).
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 

@@ -8,6 +8,8 @@ Imports System.Threading
 
 Public Module Ui
     Public ReadOnly Port As String = Path.Combine(Path.GetTempPath(), "ttyITC-" & Process.GetCurrentProcess().Id)
+    ' The documents handed to the desktop's opener, one a line.
+    Public ReadOnly Opened As String = Path.Combine(Path.GetTempPath(), "itc-opener-" & Process.GetCurrentProcess().Id, "opened")
     ' The stand-in's start values: version 0002.0011, status 0100h, outputs 3, nominal values,
     ' temperatures 23/27, fans, valve 55, error code 5, inputs 5.
     Public Const StartValues As String = "2D=2 2E=17 28=256 2A=3 30=10 31=20 32=30 33=40 34=50 " &
@@ -19,6 +21,11 @@ Public Module Ui
     Public DialogFile As String
     Private host As Control
     Private controller As Process
+
+    ' Mono's own SetEnvironmentVariable leaves the native environment, where Mono looks for xdg-open.
+    <Runtime.InteropServices.DllImport("libc")>
+    Private Function setenv(name As String, value As String, overwrite As Integer) As Integer
+    End Function
 
     ' The default instance, loaded (its Load handler run) on the UI thread as the program shows it.
     Public ReadOnly Property Main As IT_Solrirel.frmStart
@@ -77,6 +84,13 @@ Public Module Ui
             Thread.Sleep(50)
         Next
         SaveSetting("IT-Cooling", "Startup", "Portname", Port)
+        ' Stand-in for the desktop's document opener (a desktop program, not rebuilt): Mono opens a
+        ' document with xdg-open; this one notes the document if it exists.
+        Dim opener As String = Path.GetDirectoryName(Opened)
+        Directory.CreateDirectory(opener)
+        File.WriteAllText(Path.Combine(opener, "xdg-open"), "#!/bin/sh" & vbLf & "[ -f ""$1"" ] && echo ""$1"" >> " & Opened & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(opener, "xdg-open")).WaitForExit()
+        setenv("PATH", opener & ":" & Environment.GetEnvironmentVariable("PATH"), 1)
         Directory.SetCurrentDirectory(AppContext.BaseDirectory)
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
@@ -99,10 +113,10 @@ Public Module Ui
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Answer
-            ElseIf f.GetType().Name = "FileDialogForm" AndAlso f.Visible Then
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible Then
                 Dim fields() As Control = Controls(f).ToArray()
                 fields.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = DialogFile
-                fields.OfType(Of Button).First(Function(b) b.Text.Contains("&Save") OrElse b.Text.Contains("&Open")).PerformClick()
+                fields.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
             End If
         Next
     End Sub
