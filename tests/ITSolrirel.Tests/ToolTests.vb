@@ -42,12 +42,15 @@ Public Class ToolTests
     <Fact>
     Public Sub ClosingSavesPlaceSizeAndPort()
         Dim f = Ui.Main
+        For Each k In {"Left", "Top", "Width", "Height", "Portname"}
+            SaveSetting("IT-Cooling", "Startup", k, "")
+        Next
         Ui.Run(Sub()
-                   f.SetBounds(12, 34, 1000, 700)
+                   f.SetBounds(0, 0, 1114, 796)
                    f.Close()
                    Assert.False(f.Comm1.IsOpen)
                End Sub)
-        Assert.Equal({"12", "34", "1000", "700", Ui.Port},
+        Assert.Equal({"0", "0", "1114", "796", Ui.Port},
                      {"Left", "Top", "Width", "Height", "Portname"}.Select(Function(k) GetSetting("IT-Cooling", "Startup", k)).ToArray())
     End Sub
 
