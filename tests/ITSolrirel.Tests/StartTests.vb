@@ -13,6 +13,24 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub StartWithNoReachablePortSaysNoComConnected()
+        Ui.Run(Sub() Ui.Main.Close())
+        SaveSetting("IT-Cooling", "Startup", "Portname", Path.Combine(Path.GetTempPath(), "no-such-port"))
+        Dim f As IT_Solrirel.frmStart = Nothing
+        Try
+            Assert.StartsWith("Error Com Open: ", Ui.Shown(Sub() f = Ui.Main).Single())
+            Ui.Run(Sub()
+                       Assert.Equal(20, f.dgvParameter.RowCount)
+                       Assert.StartsWith("NO COM CONNECTED", f.txtStartup.Text)
+                       f.cboComPort.Text = Ui.Port
+                       f.btnComOpen.PerformClick()
+                   End Sub)
+        Finally
+            SaveSetting("IT-Cooling", "Startup", "Portname", Ui.Port)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PortClosesOpensAndReportsAPortThatCannotOpen()
         Dim f = Ui.Main
         Ui.Run(Sub()
