@@ -245,6 +245,19 @@ Partial Public Class frmStart
         End If
     End Sub
 
+    ' "Zeitgesteuert zyklisch senden": every "Zeit in s" seconds the request goes out as a click
+    ' on "Senden" sends it, until "Aus".
+    Private Sub btnTimerOn_Click(sender As System.Object, e As System.EventArgs) Handles btnTimerOn.Click
+        timZyklus.Interval = udZyklus.Value * 1000
+        timZyklus.Enabled = True
+    End Sub
+    Private Sub btnTimerOff_Click(sender As System.Object, e As System.EventArgs) Handles btnTimerOff.Click
+        timZyklus.Enabled = False
+    End Sub
+    Private Sub timZyklus_Tick(sender As System.Object, e As System.EventArgs) Handles timZyklus.Tick
+        cmdWriteRTU_Click(sender, e)
+    End Sub
+
     Private Sub btnWerkseinstellung_Click(sender As System.Object, e As System.EventArgs) Handles btnWerkseinstellung.Click
 
         Dim irow = dgvParameter.RowCount  'durch den header werden die Reihen um eine Reihe erweitert
@@ -518,6 +531,8 @@ Partial Public Class frmStart
         lblDaten.Text = SampleDataHex()
         Dim sCRC As String
         Dim str As String = lblHeader.Text & lblDaten.Text
+        ' For function 16 the byte count sits between the header and the data, as "Senden" sends it.
+        If Val(cboFunc.Text) = 16 Then str = lblHeader.Text & lblBytes.Text & lblDaten.Text
         str = ClearSpace(str)
         sCRC = CalcCRC(str)
         txtCRC.Text = sCRC

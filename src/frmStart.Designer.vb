@@ -280,6 +280,7 @@ Partial Class frmStart
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.sblZeit = New System.Windows.Forms.ToolStripStatusLabel()
         Me.timLogbuch = New System.Windows.Forms.Timer(Me.components)
+        Me.timZyklus = New System.Windows.Forms.Timer(Me.components)
         Me.lblE9 = New System.Windows.Forms.Label()
         Me.ToolStrip1.SuspendLayout()
         Me.pnlComm.SuspendLayout()

@@ -142,6 +142,7 @@ Partial Public Class frmStart
     Friend WithEvents PictureBox2 As PictureBox
     Friend WithEvents Label73 As Label
     Friend WithEvents timLogbuch As Timer
+    Friend WithEvents timZyklus As Timer
     Friend WithEvents btnPDF As ToolStripButton
     Friend WithEvents gbError As GroupBox
     Friend WithEvents lblE8 As Label

@@ -28,13 +28,36 @@ Public Class ControllerTests
                    f.dgvDataSend.Rows(0).Cells(1).Value = 7
                    f.dgvDataSend.CurrentCell = f.dgvDataSend.Rows(0).Cells(1)
                    Assert.Equal("012C 0007 ", f.lblDaten.Text)
-                   Assert.Equal(IT_Solrirel.CalcCRC("011000600002012C0007"), f.txtCRC.Text)
                    f.cmdWriteRTU.PerformClick()
+                   Assert.Equal("01100060000204012C0007" & f.txtCRC.Text, f.txtTermSend.Text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Last())
                    f.cboFunc.SelectedIndex = 0
                    f.cmdWriteRTU.PerformClick()
                    Assert.Equal("012C", f.dgvDataRec.Rows(0).Cells(0).Value)
                    Assert.Equal(7.0, f.dgvDataDezimal.Rows(0).Cells(1).Value)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TimedSendingRepeatsTheRequestUntilAus()
+        Dim f = Ui.Main
+        Dim replies As Func(Of Integer) = Function() f.txtTermRec.Text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Count(Function(l) l.StartsWith("010404"))
+        Ui.Run(Sub()
+                   f.Tab.SelectedTab = f.tabDirect
+                   f.cboFunc.SelectedIndex = 0
+                   f.ntxtStart.Value = &H3D
+                   f.ntxtAnzahl.Value = 2
+                   f.cmdClearTerm.PerformClick()
+                   f.udZyklus.Value = 1
+                   f.btnTimerOn.PerformClick()
+               End Sub)
+        Assert.True(Ui.WaitFor(Function() replies() >= 2, 10))
+        Dim count As Integer
+        Ui.Run(Sub()
+                   f.btnTimerOff.PerformClick()
+                   count = replies()
+               End Sub)
+        Threading.Thread.Sleep(2500)
+        Ui.Run(Sub() Assert.Equal(count, replies()))
     End Sub
 
     <Fact>
