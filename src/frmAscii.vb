@@ -89,7 +89,7 @@ Public Class frmAscii
 
             With ListView1
                 If .Items.Count > 0 Then
-                    If e.ItemIndex >= 32 And e.ItemIndex <> 127 Then
+                    If e.IsSelected And e.ItemIndex >= 32 And e.ItemIndex <> 127 Then
 
                         Dim sAsciiCharakter As String = String.Empty
                         For x As Integer = 0 To .Items.Count - 1

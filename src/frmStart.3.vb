@@ -130,10 +130,11 @@ Partial Public Class frmStart
                 ' implements it (Mono's SerialPort does not).
                 Try : .ParityReplace = 59 : Catch ex As NotImplementedException : End Try
                 .PortName = cboComPort.Text
-                .Parity = Ports.Parity.None
-                .DataBits = 8
-                .StopBits = IO.Ports.StopBits.One
-                .Handshake = IO.Ports.Handshake.None
+                .BaudRate = cboBaudRate.Text
+                .Parity = [Enum].Parse(GetType(Ports.Parity), cboParity.Text)
+                .DataBits = cboDataBits.Text
+                .StopBits = cboStopBits.SelectedIndex
+                .Handshake = cboHandshake.SelectedIndex
             End With
 
             'und Öffnen
@@ -189,6 +190,8 @@ Partial Public Class frmStart
         While (Comm1.BytesToRead() > 0)
 
             ReceivedByte = Comm1.ReadByte()
+            ' Bytes that arrive while the loop runs get room too.
+            If AnzahlByte > UBound(ByteFeld) Then ReDim Preserve ByteFeld(AnzahlByte)
             ByteFeld(AnzahlByte) = ReceivedByte
 
             'Byte als HEX

@@ -12,9 +12,9 @@ Partial Public Class frmStart
         ' The reply is parsed from whatever lblReceive_Direct holds once MB_SchreibLes returns.
         Dim MBrec As String = lblReceive_Direct.Text
         If Len(MBrec) < 8 Then Exit Sub
-        ' Characters 1-6 are address, function and byte count, so characters 9-10 are the low byte
-        ' of the one returned register.
-        Dim str3 As String = Mid(MBrec, 9, 2)
+        ' Characters 1-6 are address, function and byte count, so characters 7-10 are the one
+        ' returned register, whose bits 0 to 8 light the nine lamps.
+        Dim str3 As String = Mid(MBrec, 7, 4)
         Dim Lblarr() As Label = {lblE1, lblE2, lblE3, lblE4, lblE5, lblE6, lblE7, lblE8, lblE9}
         Dim iErr As Integer = CInt("&H" & str3)
         For i As Integer = 0 To 8
@@ -79,17 +79,17 @@ Partial Public Class frmStart
         If Len(MBrec) < 8 Then Exit Sub
         Dim str3 As String = Mid(MBrec, 7, 4)
         lblStatus.Text = Val("&H" & str3)
-        DeviceStatusShow(Val(str3))
+        DeviceStatusShow(Val("&H" & str3))
     End Sub
     Public Sub ReadInput()
         Dim cmdline As String = "010400450001"
         'dimension is addresse device, length of bytes next to follow, content ...
         MB_SchreibLes(cmdline)
         Dim MBrec As String = lblReceive_Direct.Text
+        If Len(MBrec) < 8 Then Exit Sub
         Dim str1 = Mid(MBrec, 7, 4)
         gbInputs.Text = "Inputs " & Val("&H" & str1)
-        ' The register must be 0 to 255, or the conversion to Byte throws OverflowException. An
-        ' empty reply also makes this conversion throw.
+        ' The register must be 0 to 255, or the conversion to Byte throws OverflowException.
         Dim ByteWert As Byte = "&H" & str1
         SetByteToInReihe(ByteWert)
     End Sub
@@ -98,6 +98,7 @@ Partial Public Class frmStart
         'dimension is addresse device, length of bytes next to follow, content ...
         MB_SchreibLes(cmdline)
         Dim MBrec As String = lblReceive_Direct.Text
+        If Len(MBrec) < 8 Then Exit Sub
         Dim str1 As String = Mid(MBrec, 7, 4)
         gbOutputs.Text = "Outputs " & Val("&H" & str1)
         Dim ByteWert As Byte = "&H" & str1
@@ -191,9 +192,10 @@ Partial Public Class frmStart
         txtRecDataCRC1.Text = Strings.Right(recCRC, 2)
         txtRecDataCRC2.Text = Strings.Left(str1, 2)
         txtRecDataCRC3.Text = Strings.Right(str1, 2)
-        ' A function 16 reply carries no register data, so only the CRC boxes are filled. The
-        ' error message at the end is not reached on this path.
+        ' A function 16 reply carries no register data, so only the CRC boxes are filled and a
+        ' checksum failure is reported here.
         If Val(cboFunc.Text) = 16 Then
+            If err_no = 2 Then MsgBox("Checksum failure", vbExclamation, "Error message")
             Exit Sub
         End If
         lblDataRec0.Text = Mid(strData, 1, 2)
@@ -268,7 +270,6 @@ Partial Public Class frmStart
             Try
                 ParamFileRead("WERKSDATEN.INI")
             Catch ex As Exception
-                comOpen = False
                 MsgBox("Werksdaten.INI nicht gefunden oder nicht zu öffnen" & ex.Message)
             End Try
         End If
@@ -351,7 +352,6 @@ Partial Public Class frmStart
         Else
             Exit Sub
         End If
-        ParamFileSave(sfdParamFile.FileName)
         sblMeldung.Text = "Parameterdatei gespeichert:  " & sfdParamFile.FileName
         Dim sDatei As String = ofdParamFile.FileName
         ' SaveSetting writes to the current user's VB and VBA Program Settings registry key. The
@@ -369,7 +369,8 @@ Partial Public Class frmStart
             If dgvParameter.Rows.Item(i).Cells(1).Value IsNot Nothing Then
                 mZeile = mZeile & (dgvParameter.Rows.Item(i).Cells(1).Value.ToString + ";")
             Else
-                ' A row with empty column 1 is still written, with only two fields.
+                ' A row with empty column 1 is still written, with an empty value field.
+                mZeile = mZeile & ";"
                 MsgBox("Wert " & Format(i + 1) & " ist leer. Bitte kontrollieren")
             End If
             ' Rows with an empty column 2 are not written at all, so later rows shift up when the
@@ -586,8 +587,12 @@ Partial Public Class frmStart
 
         MB_WriteRTU(cmd)                        'send command
         ' Error codes: 0 normal, 1 timeout, 2 checksum.
-        strData = MB_DataRec(iCount, iErrCode)  'receiving data, errors no. : normal-0 /prescripes error-1 /chrksum-error-2
+        strData = MB_DataRec(iErrCode, iCount)  'receiving data, errors no. : normal-0 /prescripes error-1 /chrksum-error-2
         If strData = "" Then
+            Exit Sub
+        End If
+        If iErrCode = 2 Then
+            MsgBox("Checksum failure", vbExclamation, "Error message")
             Exit Sub
         End If
         txtTermRec.Text &= strData & vbNewLine       'Terminal show

@@ -152,7 +152,7 @@ Partial Public Class frmStart
 
     Public Sub DeviceStatusShow(Status As Int16)
         Dim pnlWert() As Label = New Label() {lblDS1, lblDS2, lblDS3, lblDS4, lblDS5, lblDS6, lblDS7, lblDS8}
-        Dim WorstE2 As String = HexToBin(Status)
+        Dim WorstE2 As String = HexToBin(Hex(Status))
         ' The lowest six bits of the 16-digit binary string drive the output panels.
         Dim ByteNow As Integer = BinToDez(Strings.Right(WorstE2, 6))
         SetByteToOutReihe(ByteNow)

@@ -20,12 +20,12 @@ Module modConversions
     End Function
 
     Public Function DezLongToByte8(Zahl As Long) As String
-        ' Returns four hex digits, the same as DezToByte4.
+        ' Returns eight hex digits, e.g. 1600000000 Unix seconds give "5F5E1000".
         If Zahl > 0 Then
-            Dim Res As String = "000" & Hex(Zahl)
-            Return Right(Res, 4)
+            Dim Res As String = "0000000" & Hex(Zahl)
+            Return Right(Res, 8)
         Else
-            Return "0000"
+            Return "00000000"
         End If
     End Function
 
@@ -132,7 +132,7 @@ Module modConversions
 
     Public Function DezAusHexWert(Zahl As String) As Long
         If Val(Zahl) < 0 Then
-            Return 65535 + Val(Zahl)
+            Return 65536 + Val(Zahl)
         Else
             Return Val(Zahl)
         End If
@@ -189,12 +189,14 @@ Module modConversions
         Dezfilter = 1
     End Function
 
-    Private Function TrennCR(Eingang) As String
+    Private Function TrennCR(ByRef Eingang) As String
         TrennCR = 0
         Dim Pos As Integer
         Dim Len1 As Integer
         Try
             If Eingang = "" Then Exit Function
+            ' The last line may end without a line break.
+            If InStr(Eingang, vbCrLf) = 0 Then Eingang = Eingang & vbCrLf
             Pos = InStr(Eingang, vbCrLf)
             Len1 = Len(Eingang)
             If Len1 = 1 Then
@@ -215,11 +217,13 @@ Module modConversions
         End Try
     End Function
 
-    Public Function TrennSemi(Eingang As String) As String
+    Public Function TrennSemi(ByRef Eingang As String) As String
         TrennSemi = ""
         Try
             TrennSemi = 0
             If Eingang = "" Then Exit Function
+            ' The last field may end without ";".
+            If InStr(Eingang, ";") = 0 Then Eingang = Eingang & ";"
 
             ' Returns the trimmed text before the first ";"; a leading ";" gives an empty field.
             Dim Pos As Integer = InStr(Eingang, ";")

@@ -67,7 +67,7 @@ Module modModbusCommon
 
     End Sub
 
-    Public Function MB_DataRec(Fehl As Integer, anzahl As Integer) As String
+    Public Function MB_DataRec(ByRef Fehl As Integer, anzahl As Integer) As String
         Dim x As Long
         Dim StartTime As Single
         Dim Data As String
@@ -83,6 +83,7 @@ Module modModbusCommon
 
             If frmSTART.lblReceive_Direct.Text.Length > 0 Then
                 MB_DataRec = frmSTART.lblReceive_Direct.Text
+                Fehl = 0
             Else
                 MsgBox("Keine Antwort ...", 0, "Anfrageantwort")
                 Exit Function
@@ -110,7 +111,7 @@ Module modModbusCommon
         End Try
     End Function
 
-    Sub MB_DataSelect(Data, Adr, Stat, channel, AD1, AD2, AD3, CRC)
+    Sub MB_DataSelect(Data, ByRef Adr, ByRef Stat, ByRef channel, ByRef AD1, ByRef AD2, ByRef AD3, ByRef CRC)
         Adr = Microsoft.VisualBasic.Left(Data, 2)
         Stat = Mid(Data, 3, 2)
         ' Two-byte fields arrive low byte first and are reordered here, e.g. "3412" gives "1234".
@@ -118,7 +119,7 @@ Module modModbusCommon
         AD1 = Mid(Data, 11, 2) & Mid(Data, 9, 2)
         AD2 = Mid(Data, 15, 2) & Mid(Data, 13, 2)
         AD3 = Mid(Data, 19, 2) & Mid(Data, 17, 2)
-        CRC = Mid(Data, 21, 2)
+        CRC = Mid(Data, 21, 4)
     End Sub
 
     Function CRC(ByVal buf() As Byte, ByVal BufLen As Integer) As Object

@@ -28,6 +28,8 @@ Public Class ConfigTests
                    For i As Integer = 0 To 19
                        f.dgvParameter.Rows(i).SetValues("P" & i, CStr(i), i & " [s]")
                    Next
+                   ' a row with text but no value is saved with an empty value field
+                   f.dgvParameter.Rows(5).Cells(1).Value = Nothing
                    Dim saved() As String = rows()
                    f.btnParamdateiSpeichern.PerformClick()
                    For i As Integer = 0 To 19

@@ -107,7 +107,20 @@ Public Class ControllerTests
                    Assert.Equal(Color.Pink, f.lblE1.BackColor)
                    Assert.Equal(Color.Transparent, f.lblE2.BackColor)
                    Assert.Equal(Color.Pink, f.lblE3.BackColor)
+                   ' status 00C0h, hex digits with a letter: status lamps 1 and 2
+                   IT_Solrirel.MB_SchreibLes("0110002800010200C0")
+                   f.btn1Lesen.PerformClick()
+                   IT_Solrirel.MB_SchreibLes("011000280001020100")
+                   Assert.Equal({f.lblDS1, f.lblDS2}, lamps.Where(Function(l) l.BackColor = Color.PaleGreen).ToArray())
                End Sub)
+        ' a controller that does not answer (its line held): each read says so, none fails
+        Process.Start("pkill", "-STOP -f link=" & Ui.Port).WaitForExit()
+        Try
+            Assert.Equal(Enumerable.Repeat("Keine Antwort ...", 6), Ui.Shown(Sub() f.btn1Lesen.PerformClick()))
+        Finally
+            Process.Start("pkill", "-CONT -f link=" & Ui.Port).WaitForExit()
+            Threading.Thread.Sleep(500)
+        End Try
     End Sub
 
     <Fact>
@@ -134,10 +147,14 @@ Public Class ControllerTests
         Ui.Run(Sub()
                    f.Tab.SelectedTab = f.tabMon
                    f.lblE1.BackColor = Color.Transparent
+                   ' error code 0105h: error lamps 1, 3 and 9
+                   IT_Solrirel.MB_SchreibLes("011000440001020105")
                    f.btnErrorTest.PerformClick()
+                   IT_Solrirel.MB_SchreibLes("011000440001020005")
                    Assert.Equal(Color.Pink, f.lblE1.BackColor)
                    Assert.Equal(Color.Transparent, f.lblE2.BackColor)
                    Assert.Equal(Color.Pink, f.lblE3.BackColor)
+                   Assert.Equal(Color.Pink, f.lblE9.BackColor)
                End Sub)
     End Sub
 

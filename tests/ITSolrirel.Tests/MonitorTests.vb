@@ -53,12 +53,13 @@ Public Class MonitorTests
         Dim f = Ui.Main
         Ui.Run(Sub()
                    f.Tab.SelectedTab = f.tabMon
-                   f.MaskOut.Text = "101"
+                   ' 321 = bits 0, 6 and 8
+                   f.MaskOut.Text = "321"
                    f.btnTestOutput.PerformClick()
                    Assert.Equal(Color.Lime, f.pnlOut1.BackColor)
                    Assert.Equal(Color.Transparent, f.pnlOut2.BackColor)
                    Dim lamps() As Label = {f.lblDS1, f.lblDS2, f.lblDS3, f.lblDS4, f.lblDS5, f.lblDS6, f.lblDS7, f.lblDS8}
-                   Assert.Equal({f.lblDS3}, lamps.Where(Function(l) l.BackColor = Color.PaleGreen).ToArray())
+                   Assert.Equal({f.lblDS1, f.lblDS3}, lamps.Where(Function(l) l.BackColor = Color.PaleGreen).ToArray())
                End Sub)
     End Sub
 End Class

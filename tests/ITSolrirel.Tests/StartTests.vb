@@ -46,11 +46,17 @@ Public Class StartTests
         Assert.StartsWith("Error Com Open: ", shown.Single())
         Ui.Run(Sub()
                    f.cboComPort.Text = Ui.Port
+                   f.cboBaudRate.Text = "38400"
                    f.btnComOpen.PerformClick()
                    Assert.True(f.Comm1.IsOpen)
                    Assert.Equal(Color.LightGreen, f.picOpen.BackColor)
                    Assert.False(f.cboBaudRate.Enabled)
                    Assert.False(f.btnComOpen.Enabled)
+                   ' the port takes the settings shown: the picked baud rate, even parity
+                   Assert.Equal({"38400", "Even"}, {CStr(f.Comm1.BaudRate), f.Comm1.Parity.ToString()})
+                   f.btnComClose.PerformClick()
+                   f.cboBaudRate.Text = "19200"
+                   f.btnComOpen.PerformClick()
                End Sub)
     End Sub
 
