@@ -1,4 +1,0 @@
-Partial Public Class frmStart
-    Inherits System.Windows.Forms.Form
-
-End Class
