@@ -3,7 +3,7 @@ Public Class frmAscii
     Private TempImageList As New ImageList
 
 
-    Private Sub FrmAsciiCodes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmAscii_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         TempImageList.Dispose()
     End Sub
 
@@ -60,7 +60,7 @@ Public Class frmAscii
     ''' <summary>
     ''' The button is always left disabled. -1 means no row is given.
     ''' </summary>
-    Private Sub SetDefaul(Optional iItemIndex As Integer = -1)
+    Private Sub SetDefault(Optional iItemIndex As Integer = -1)
         With btnInsertASCIICode
             If iItemIndex > -1 Then
                 If iItemIndex >= 32 And iItemIndex <> 127 Then
@@ -123,11 +123,11 @@ Public Class frmAscii
 
 
                     Else
-                        SetDefaul(e.ItemIndex)
+                        SetDefault(e.ItemIndex)
                     End If
 
                 Else
-                    SetDefaul()
+                    SetDefault()
                 End If
             End With
         Catch ex As Exception
@@ -202,24 +202,24 @@ Public Class frmAscii
                     End If
                     Dim tEditZeichen As String = System.Net.WebUtility.HtmlEncode(Zeichen)
 
-                    Dim labelNbsp As String = "&#" & Format(a, "0#") & ";"
+                    Dim tNumEntity As String = "&#" & Format(a, "0#") & ";"
 
                     ' An unchanged result means the character needs no escaping, and only the
                     ' numeric entity is shown.
                     If tEditZeichen = Zeichen Then
                         If a >= 32 And a <> 127 Then
-                            .Items(.Items.Count - 1).SubItems.Add(labelNbsp)
+                            .Items(.Items.Count - 1).SubItems.Add(tNumEntity)
                         Else
-                            .Items(.Items.Count - 1).SubItems.Add("( " + labelNbsp + " )")
+                            .Items(.Items.Count - 1).SubItems.Add("( " + tNumEntity + " )")
                         End If
                     Else
                         ' For some codes HtmlEncode itself returns the numeric entity, so it is
                         ' shown once rather than twice.
-                        If tEditZeichen = labelNbsp Then
+                        If tEditZeichen = tNumEntity Then
                             .Items(.Items.Count - 1).SubItems.Add(tEditZeichen)
                         Else
                             ' For example, 38 gives "&#38; (&amp;)".
-                            .Items(.Items.Count - 1).SubItems.Add(labelNbsp + " (" + tEditZeichen + ")")
+                            .Items(.Items.Count - 1).SubItems.Add(tNumEntity + " (" + tEditZeichen + ")")
                         End If
                     End If
 

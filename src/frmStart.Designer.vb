@@ -173,7 +173,7 @@ Partial Class frmStart
         Me.pnlIn2 = New System.Windows.Forms.Panel()
         Me.pnlIn3 = New System.Windows.Forms.Panel()
         Me.pnlIn4 = New System.Windows.Forms.Panel()
-        Me.Mask = New System.Windows.Forms.TextBox()
+        Me.MaskIn = New System.Windows.Forms.TextBox()
         Me.btnTestInput = New System.Windows.Forms.Button()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label32 = New System.Windows.Forms.Label()
@@ -255,7 +255,7 @@ Partial Class frmStart
         Me.pnlConfig1 = New System.Windows.Forms.Panel()
         Me.gbUnixTime = New System.Windows.Forms.GroupBox()
         Me.Label70 = New System.Windows.Forms.Label()
-        Me.lblUnicDateTime = New System.Windows.Forms.Label()
+        Me.lblUnixDateTime = New System.Windows.Forms.Label()
         Me.btnTimeRead = New System.Windows.Forms.Button()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.lblTimeLow = New System.Windows.Forms.Label()
@@ -2139,7 +2139,7 @@ Partial Class frmStart
         Me.gbInputs.Controls.Add(Me.pnlIn2)
         Me.gbInputs.Controls.Add(Me.pnlIn3)
         Me.gbInputs.Controls.Add(Me.pnlIn4)
-        Me.gbInputs.Controls.Add(Me.Mask)
+        Me.gbInputs.Controls.Add(Me.MaskIn)
         Me.gbInputs.Controls.Add(Me.btnTestInput)
         Me.gbInputs.Controls.Add(Me.Label31)
         Me.gbInputs.Controls.Add(Me.Label32)
@@ -2202,12 +2202,12 @@ Partial Class frmStart
         Me.pnlIn4.Size = New System.Drawing.Size(17, 19)
         Me.pnlIn4.TabIndex = 147
         '
-        'Mask
+        'MaskIn
         '
-        Me.Mask.Location = New System.Drawing.Point(90, 183)
-        Me.Mask.Name = "Mask"
-        Me.Mask.Size = New System.Drawing.Size(37, 23)
-        Me.Mask.TabIndex = 146
+        Me.MaskIn.Location = New System.Drawing.Point(90, 183)
+        Me.MaskIn.Name = "MaskIn"
+        Me.MaskIn.Size = New System.Drawing.Size(37, 23)
+        Me.MaskIn.TabIndex = 146
         '
         'btnTestInput
         '
@@ -3070,7 +3070,7 @@ Partial Class frmStart
         'gbUnixTime
         '
         Me.gbUnixTime.Controls.Add(Me.Label70)
-        Me.gbUnixTime.Controls.Add(Me.lblUnicDateTime)
+        Me.gbUnixTime.Controls.Add(Me.lblUnixDateTime)
         Me.gbUnixTime.Controls.Add(Me.btnTimeRead)
         Me.gbUnixTime.Controls.Add(Me.lblTimeLow)
         Me.gbUnixTime.Controls.Add(Me.lblTimeHigh)
@@ -3101,14 +3101,14 @@ Partial Class frmStart
         Me.Label70.Text = "Zurückgerechnet"
         Me.Label70.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'lblUnicDateTime
+        'lblUnixDateTime
         '
-        Me.lblUnicDateTime.AutoSize = True
-        Me.lblUnicDateTime.Location = New System.Drawing.Point(124, 106)
-        Me.lblUnicDateTime.Name = "lblUnicDateTime"
-        Me.lblUnicDateTime.Size = New System.Drawing.Size(91, 17)
-        Me.lblUnicDateTime.TabIndex = 139
-        Me.lblUnicDateTime.Text = "Controllerzeit"
+        Me.lblUnixDateTime.AutoSize = True
+        Me.lblUnixDateTime.Location = New System.Drawing.Point(124, 106)
+        Me.lblUnixDateTime.Name = "lblUnixDateTime"
+        Me.lblUnixDateTime.Size = New System.Drawing.Size(91, 17)
+        Me.lblUnixDateTime.TabIndex = 139
+        Me.lblUnixDateTime.Text = "Controllerzeit"
         '
         'btnTimeRead
         '

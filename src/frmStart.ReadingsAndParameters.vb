@@ -106,17 +106,17 @@ Partial Public Class frmStart
     End Sub
 
     Private Sub btnZLesen_Click(sender As System.Object, e As System.EventArgs) Handles btnZLesen.Click
-        Dim Ivall As Integer = Val(txtZykluszeit.Text)
+        Dim iZykluszeit As Integer = Val(txtZykluszeit.Text)
         ' Accepted cycle time is 1 to 600.
-        If Ivall < 1 Or Ivall > 600 Then
+        If iZykluszeit < 1 Or iZykluszeit > 600 Then
             MsgBox("Zykluszeit " & txtZykluszeit.Text & "ist ungültig")
             Exit Sub
         End If
         ' The caption text doubles as the on/off state, so changing either caption string breaks
         ' the toggle.
         If btnZLesen.Text = "Cyclic reading" Then        'not reading yet, enable it
-            timeLeft = Ivall
-            timMonitor.Tag = Ivall
+            timeLeft = iZykluszeit
+            timMonitor.Tag = iZykluszeit
             timMonitor.Enabled = True
             timMonitor.Interval = 100
             btnZLesen.Text = "STOP"
@@ -607,8 +607,8 @@ Partial Public Class frmStart
         ' a matching grid row.
         If iNumber <> itmp Then MsgBox(Str(iNumber) & " Werte empfangen")    'Achtung sollte gleich sein
         For i As Integer = 0 To itmp - 1                            '0 to number of all registers -1
-            Dim iValue As String = "&H" & Mid(SWork, 1 + 4 * i, 4)
-            dgvParameter.Rows(i).Cells(1).Value = Val(iValue)       'red value now in the grid
+            Dim sValue As String = "&H" & Mid(SWork, 1 + 4 * i, 4)
+            dgvParameter.Rows(i).Cells(1).Value = Val(sValue)       'red value now in the grid
         Next
     End Sub
 End Class

@@ -6,8 +6,8 @@ Partial Public Class frmStart
     Private Sub btnParamWrite_Click(sender As Object, e As EventArgs) Handles btnParamWrite.Click
         'Parameter schreiben 20 word
         Dim TXD As String = "0110000000"
-        Dim RegNrFirst, AnzReg As Integer
-        Dim ReadComment As String = ""
+        Dim iErrCode, iCount As Integer
+        Dim ParamHex As String = ""
 
         If Not Comm1.IsOpen Then
             MessageBox.Show("No Com Connected!")
@@ -22,23 +22,23 @@ Partial Public Class frmStart
             Dim iDez As Integer = dgvParameter.Rows(i).Cells(1).Value
             ' Each value is sent as one four-digit hex word; zero and negative values are sent as
             ' "0000".
-            Dim iHex As String = DezToByte4(iDez)
-            ReadComment = ReadComment + iHex
+            Dim sHex As String = DezToByte4(iDez)
+            ParamHex = ParamHex + sHex
         Next
         ' Byte count is half the hex length: 20 words are 80 hex digits, which gives 40 bytes,
         ' sent as "28".
-        Dim byteCount As String = DezToByte2(Len(ReadComment) / 2)
-        TXD = TXD & byteCount & ReadComment
-        txtTermSend.Text = txtTermSend.Text & ReadComment & vbCrLf
+        Dim byteCount As String = DezToByte2(Len(ParamHex) / 2)
+        TXD = TXD & byteCount & ParamHex
+        txtTermSend.Text = txtTermSend.Text & ParamHex & vbCrLf
         MB_WriteRTU(TXD)
 
-        Dim Result As String = MB_DataRec(RegNrFirst, AnzReg)
+        Dim Result As String = MB_DataRec(iErrCode, iCount)
 
     End Sub
 
     Private Sub btnTimeRead_Click(sender As Object, e As EventArgs) Handles btnTimeRead.Click
         Dim TXD As String = "010400500002"
-        Dim ZeitUnic As Date
+        Dim ZeitUnix As Date
         Dim AnzahlSek As Long
 
         AnzahlSek = UnixSeconds(Now)
@@ -57,8 +57,8 @@ Partial Public Class frmStart
 
         ' The 32-bit value is read as seconds since the 1970 start date and shown without any
         ' time-zone change.
-        ZeitUnic = CDate(VB_CTime(Val("&H" & sZeit)))
-        lblUnicDateTime.Text = ZeitUnic
+        ZeitUnix = CDate(VB_CTime(Val("&H" & sZeit)))
+        lblUnixDateTime.Text = ZeitUnix
     End Sub
 
     Private Sub btnTimeSet_Click(sender As Object, e As EventArgs) Handles btnTimeSet.Click
@@ -68,16 +68,16 @@ Partial Public Class frmStart
         '+++++++++++++++++++++++++++++++++++++++
         sblMeldung.Text = "Uhrzeit stellen"
         Dim TXD As String = "01100050000204"
-        Dim ZeitHexLow As String
+        Dim ZeitHex As String
         ' lblHexSec is filled by UnixSeconds when the time is read, so the clock must be read
         ' before it can be set.
-        ZeitHexLow = ClearSpace(lblHexSec.Text)
+        ZeitHex = ClearSpace(lblHexSec.Text)
         ' The high word goes first and the low word second, as btnTimeRead reads them; for
         ' example "5F5E1000" is sent as "5F5E" then "1000".
-        Dim TXD_Time As String = Strings.Right(ZeitHexLow, 4)
-        Dim TXD_Time2 As String = Strings.Left(ZeitHexLow, 4)
+        Dim TXD_TimeLow As String = Strings.Right(ZeitHex, 4)
+        Dim TXD_TimeHigh As String = Strings.Left(ZeitHex, 4)
 
-        TXD = TXD & TXD_Time2 & TXD_Time
+        TXD = TXD & TXD_TimeHigh & TXD_TimeLow
         MB_SchreibLes(TXD)
     End Sub
 
@@ -87,20 +87,20 @@ Partial Public Class frmStart
 
     Private Sub btnTestInput_Click(sender As Object, e As EventArgs) Handles btnTestInput.Click
         Dim MaskByte As Byte
-        If Len(Mask.Text) = 0 Then
+        If Len(MaskIn.Text) = 0 Then
             MaskByte = 0
         End If
         ' Values up to 255 are accepted, but only bits 0 to 5 are shown.
-        If Val(Mask.Text) > 255 Then
+        If Val(MaskIn.Text) > 255 Then
             MsgBox("Wert zu groß")
             Exit Sub
         End If
 
-        If Val(Mask.Text) < 0 Then
+        If Val(MaskIn.Text) < 0 Then
             MsgBox("Wert ist negativ")
             Exit Sub
         End If
-        MaskByte = Val(Mask.Text)
+        MaskByte = Val(MaskIn.Text)
         SetByteToInReihe(MaskByte)
     End Sub
 
@@ -151,19 +151,19 @@ Partial Public Class frmStart
     End Sub
 
     Public Sub DeviceStatusShow(Status As Int16)
-        Dim pnlWert() As Label = New Label() {lblDS1, lblDS2, lblDS3, lblDS4, lblDS5, lblDS6, lblDS7, lblDS8}
-        Dim WorstE2 As String = HexToBin(Hex(Status))
+        Dim lblWert() As Label = New Label() {lblDS1, lblDS2, lblDS3, lblDS4, lblDS5, lblDS6, lblDS7, lblDS8}
+        Dim StatusBin As String = HexToBin(Hex(Status))
         ' The lowest six bits of the 16-digit binary string drive the output panels.
-        Dim ByteNow As Integer = BinToDez(Strings.Right(WorstE2, 6))
+        Dim ByteNow As Integer = BinToDez(Strings.Right(StatusBin, 6))
         SetByteToOutReihe(ByteNow)
-        Dim WorstE1 = BinToDez(Strings.Left(WorstE2, 10))
+        Dim StatusBits = BinToDez(Strings.Left(StatusBin, 10))
         For i As Integer = 0 To 7
-            If (WorstE1 And (CLng(2 ^ i))) > 0 Then
-                pnlWert(i).BackColor = Color.PaleGreen
-                pnlWert(i).Font = New Font(pnlWert(i).Font, FontStyle.Bold)
+            If (StatusBits And (CLng(2 ^ i))) > 0 Then
+                lblWert(i).BackColor = Color.PaleGreen
+                lblWert(i).Font = New Font(lblWert(i).Font, FontStyle.Bold)
             Else
-                pnlWert(i).BackColor = Color.Transparent
-                pnlWert(i).Font = New Font(pnlWert(i).Font, FontStyle.Regular)
+                lblWert(i).BackColor = Color.Transparent
+                lblWert(i).Font = New Font(lblWert(i).Font, FontStyle.Regular)
             End If
         Next
 
@@ -237,8 +237,8 @@ Partial Public Class frmStart
 
     Private Sub btnServiceReadInputs_Click(sender As Object, e As EventArgs) Handles btnServiceReadInputs.Click
         ' Two registers are requested from 0045, but only the first word is evaluated.
-        Dim RelaisMask As String = "010400450002"
-        MB_SchreibLes(RelaisMask)
+        Dim TXD As String = "010400450002"
+        MB_SchreibLes(TXD)
 
         Try
             Dim RelaisIstHex As String = Mid(lblReceive_Direct.Text, 7, 4)
@@ -346,7 +346,7 @@ Partial Public Class frmStart
         End If
     End Sub
 
-    Dim SekJahr As Integer
+    Dim SekLetzt As Integer
 
     Private Sub timLogbuch_Tick(sender As Object, e As EventArgs) Handles timLogbuch.Tick
         ' Fields are separated by ";" and begin with the current time in the general date format.
@@ -355,8 +355,8 @@ Partial Public Class frmStart
         ' Timer counts seconds since midnight; when it does not increase, as after midnight or
         ' with two ticks in the same second, the log is closed and a new file is opened.
         Sek = CInt(DateAndTime.Timer)
-        If Sek > SekJahr Then
-            SekJahr = Sek
+        If Sek > SekLetzt Then
+            SekLetzt = Sek
         Else
             LogFileClose()
             mFileNr = FreeFile()
@@ -389,11 +389,11 @@ Partial Public Class frmStart
         Try : System.Diagnostics.Process.Start("Kurzanleitung.pdf") : Catch ex As System.ComponentModel.Win32Exception : System.Diagnostics.Process.Start("xdg-open", "Kurzanleitung.pdf") : End Try
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles btnPDF.Click
+    Private Sub btnPDF_Click(sender As Object, e As EventArgs) Handles btnPDF.Click
         Try : System.Diagnostics.Process.Start("Kurzanleitung.PDF") : Catch ex As System.ComponentModel.Win32Exception : System.Diagnostics.Process.Start("xdg-open", "Kurzanleitung.PDF") : End Try
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnErrorTest.Click
+    Private Sub btnErrorTest_Click(sender As Object, e As EventArgs) Handles btnErrorTest.Click
         ReadError()
     End Sub
 End Class

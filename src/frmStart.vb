@@ -39,7 +39,7 @@ Partial Public Class frmStart
     Friend WithEvents lblTimeHigh As Label
     Friend WithEvents btnTimeRead As Button
     Friend WithEvents Label70 As Label
-    Friend WithEvents lblUnicDateTime As Label
+    Friend WithEvents lblUnixDateTime As Label
     Friend WithEvents btnSetOutMask As Button
     Friend WithEvents chkRelais4 As CheckBox
     Friend WithEvents chkRelais3 As CheckBox
@@ -63,11 +63,7 @@ Partial Public Class frmStart
     Friend WithEvents pnlIn2 As Panel
     Friend WithEvents pnlIn3 As Panel
     Friend WithEvents pnlIn4 As Panel
-    ''' <summary>
-    ''' This field is named Mask, and the output mask box below is MaskOut. Code that reads or
-    ''' writes an input mask has to use this name exactly.
-    ''' </summary>
-    Friend WithEvents Mask As TextBox
+    Friend WithEvents MaskIn As TextBox
     Friend WithEvents btnTestInput As Button
     Friend WithEvents Label31 As Label
     Friend WithEvents Label32 As Label

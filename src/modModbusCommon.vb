@@ -29,8 +29,8 @@ Module modModbusCommon
             ' Waits until one full second has passed; returns 1 when any bytes arrived, 0 on
             ' timeout. The reply content is not checked here.
             Timeout = DateDiff(DateInterval.Second, StartTime, Now) ' vergangene Zeit ermitteln
-            If frmSTART.Comm1.BytesToRead > 0 Then
-                frmSTART.ReceiveBytes()
+            If frmStart.Comm1.BytesToRead > 0 Then
+                frmStart.ReceiveBytes()
                 MB_Check = MB_Check + 1
                 Exit Do
             End If
@@ -49,8 +49,8 @@ Module modModbusCommon
         Temp = ""
         Try
             ' Stale bytes are discarded so an old reply is not read as the answer to this frame.
-            frmSTART.Comm1.DiscardInBuffer()
-            frmSTART.Comm1.DiscardOutBuffer()
+            frmStart.Comm1.DiscardInBuffer()
+            frmStart.Comm1.DiscardOutBuffer()
             For i = 1 To l
                 HexNumber = "&H" & Mid(Data, 2 * i - 1, 2) ' Für jedes Byte Hexzahl festleben
                 ByteOut(i - 1) = Val(HexNumber) ' in Byte umrechnen
@@ -59,8 +59,8 @@ Module modModbusCommon
 
             Next
 
-            frmSTART.txtTermSend.Text += Data + vbCrLf
-            frmSTART.Comm1.Write(ByteOut, 0, l)
+            frmStart.txtTermSend.Text += Data + vbCrLf
+            frmStart.Comm1.Write(ByteOut, 0, l)
         Catch ex As Exception
             MsgBox("Error MB_BytesSend: " + ex.Message)
         End Try
@@ -79,10 +79,10 @@ Module modModbusCommon
             Fehl = 1
             anzahl = 0
             MB_DataRec = ""
-            frmSTART.ReceiveBytes()
+            frmStart.ReceiveBytes()
 
-            If frmSTART.lblReceive_Direct.Text.Length > 0 Then
-                MB_DataRec = frmSTART.lblReceive_Direct.Text
+            If frmStart.lblReceive_Direct.Text.Length > 0 Then
+                MB_DataRec = frmStart.lblReceive_Direct.Text
                 Fehl = 0
             Else
                 MsgBox("Keine Antwort ...", 0, "Anfrageantwort")
@@ -187,16 +187,16 @@ Module modModbusCommon
     End Function
 
     Public Sub MB_SchreibLes(MBString)
-        Dim Anzahl As Integer
+        Dim iErrCode As Integer
         Dim str As String
 
-        Anzahl = 0
+        iErrCode = 0
         str = "" ' große Datenkette, getrennt durch ";"
         ' Cleared first so MB_DataRec sees only the reply to this request.
-        frmSTART.lblReceive_Direct.Text = ""
+        frmStart.lblReceive_Direct.Text = ""
 
         Call MB_WriteRTU(MBString)
-        str = MB_DataRec(Anzahl, 0)
+        str = MB_DataRec(iErrCode, 0)
 
     End Sub
 

@@ -185,13 +185,13 @@ Public Class ControllerTests
                    f.btnTimeRead.PerformClick()
                    f.btnTimeSet.PerformClick()
                    f.btnTimeRead.PerformClick()
-                   Assert.InRange((CDate(f.lblUnicDateTime.Text) - Now).TotalSeconds, -5, 5)
+                   Assert.InRange((CDate(f.lblUnixDateTime.Text) - Now).TotalSeconds, -5, 5)
                    Assert.Equal(Left(f.lblHexSec.Text, 4), f.lblTimeHigh.Text)
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub AJobWithThePortClosedSaysNoComConnected()
+    Public Sub AReadWithThePortClosedSaysNoComConnected()
         Dim f = Ui.Main
         Ui.Run(Sub()
                    f.Tab.SelectedTab = f.tabMon

@@ -35,14 +35,14 @@ Public Class MonitorTests
         Dim f = Ui.Main
         Ui.Run(Sub()
                    f.Tab.SelectedTab = f.tabMon
-                   f.Mask.Text = "5"
+                   f.MaskIn.Text = "5"
                    f.btnTestInput.PerformClick()
                    Assert.Equal({Color.Lime, Color.Transparent, Color.Lime, Color.Transparent},
                                 {f.pnlIn1.BackColor, f.pnlIn2.BackColor, f.pnlIn3.BackColor, f.pnlIn4.BackColor})
                End Sub)
         For Each bad In {({"300", "Wert zu groß"}), ({"-1", "Wert ist negativ"})}
             Assert.Equal({bad(1)}, Ui.Shown(Sub()
-                                                f.Mask.Text = bad(0)
+                                                f.MaskIn.Text = bad(0)
                                                 f.btnTestInput.PerformClick()
                                             End Sub))
         Next
