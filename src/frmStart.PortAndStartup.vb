@@ -24,7 +24,7 @@ Partial Public Class frmStart
         btnStartUp.ToolTipText = "Nochmal alle Geräte abfragen"
 
         btnNewPort_Click(sender, e)
-        Text = "Version: " & "2.1.1.5"
+        Text = gVersion
         Dim PI As String = GetSetting("IT-Cooling", "Startup", "Startfile", "WERKSDATEN.INI")
         cboFunc.SelectedIndex = 0
         ' Replaces the first port picked by btnNewPort_Click with the saved one before the port is
@@ -34,11 +34,11 @@ Partial Public Class frmStart
         btnComOpen_Click(sender, e)
         BuildGridDataSend()
         BuildGridDataRec(12, 8)
-        BuildGridParameter(20)
+        BuildGridParameter(PARACOUNT)
         ShowStartUp()
         'Protokollparameter
         Comm1.Parity = Ports.Parity.Even
-        DeviceStatusShow(Val(0))
+        DeviceStatusShow(0)
         SetByteToOutReihe(0)
         SetByteToInReihe(0)
     End Sub
@@ -221,7 +221,7 @@ Partial Public Class frmStart
 
         ' With no open port it clears the controller boxes and stops before any query is sent.
         If Comm1.IsOpen Then
-            txtStartup.Text = Format(Comm1.PortName, "") & " connected" & vbCrLf
+            txtStartup.Text = Comm1.PortName & " connected" & vbCrLf
         Else
             txtStartup.Text = "NO COM CONNECTED" & vbCrLf
             txtStartup.Text &= "Only local working possible"
@@ -248,7 +248,6 @@ Partial Public Class frmStart
 
             txtStartup.Text &= myDev & vbCrLf
             txtStartup.Refresh()
-            StartIndex = "0004002D0002"
             indBMS1.BackColor = Color.PaleGreen
             indBMS1.Text = "Controller 1"
         Else

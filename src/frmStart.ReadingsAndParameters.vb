@@ -179,7 +179,7 @@ Partial Public Class frmStart
         ' into bytes and checked again, e.g. "0104020019" gives the bytes 01 04 02 00 19.
         Dim recCRC As String = Strings.Right(strData, 4)              'Last bytes are CRC 2 bytes
         strData = Strings.Left(strData, Len(strData) - 4)
-        Dim lengthWORK As String = Len(strData)
+        Dim lengthWORK As Integer = Len(strData)
         Dim Ubergabe(lengthWORK / 2) As Byte
         For i As Integer = 0 To lengthWORK / 2 - 1
             Ubergabe(i) = "&H" & Mid(strData, 2 * i + 1, 2)
@@ -262,7 +262,6 @@ Partial Public Class frmStart
 
     Private Sub btnWerkseinstellung_Click(sender As System.Object, e As System.EventArgs) Handles btnWerkseinstellung.Click
 
-        Dim irow = dgvParameter.RowCount  'durch den header werden die Reihen um eine Reihe erweitert
         Dim Frage = MsgBox("Daten gesichert? Wirklich alle Werte überschreiben? ", MsgBoxStyle.YesNo)
         If Frage = vbYes Then
             ' The relative file name resolves against the current working directory.
@@ -353,7 +352,6 @@ Partial Public Class frmStart
             Exit Sub
         End If
         sblMeldung.Text = "Parameterdatei gespeichert:  " & sfdParamFile.FileName
-        Dim sDatei As String = ofdParamFile.FileName
         ' SaveSetting writes to the current user's VB and VBA Program Settings registry key. The
         ' start file entry is cleared here.
         SaveSetting("IT-Cooling", "Startup", "Startfile", "")
@@ -431,7 +429,7 @@ Partial Public Class frmStart
             .Rows(0).HeaderCell.Value = "Dezimal"
         End With
         For iSp As Integer = 1 To Spalten
-            dgvDataSend.Columns.Item(iSp - 1).Width = CInt(41)
+            dgvDataSend.Columns.Item(iSp - 1).Width = 41
             dgvDataSend.Columns.Item(iSp - 1).Name = Str(iSp)
             dgvDataSend.Rows(0).Cells(iSp - 1).Value = 0
         Next
@@ -450,9 +448,9 @@ Partial Public Class frmStart
             .Rows(0).HeaderCell.Value = "1"
         End With
         For icol As Integer = 1 To Spalten
-            dgvDataRec.Columns.Item(icol - 1).Width = CInt(41)
+            dgvDataRec.Columns.Item(icol - 1).Width = 41
             dgvDataRec.Columns.Item(icol - 1).Name = Str(icol)
-            dgvDataDezimal.Columns.Item(icol - 1).Width = CInt(41)
+            dgvDataDezimal.Columns.Item(icol - 1).Width = 41
             dgvDataDezimal.Columns.Item(icol - 1).Name = Str(icol)
         Next
         For irow As Integer = 1 To Reihen
@@ -470,7 +468,7 @@ Partial Public Class frmStart
     Private Sub ntxtStart_ValueChanged(sender As System.Object, e As System.EventArgs) Handles ntxtStart.ValueChanged
         Dim str As String
         Dim iAdr As Integer = Convert.ToInt32(ntxtStart.Value)
-        str = DezToByte4(Val(iAdr))
+        str = DezToByte4(iAdr)
         str = str & " "
         Dim lblString As String = lblHeader.Text
         ' Header text layout is "AA FF SSSS NNNN": address at 1-2, function at 4-5, start at 7-10,
@@ -502,18 +500,17 @@ Partial Public Class frmStart
     Private Sub ntxtAdr_ValueChanged(sender As System.Object, e As System.EventArgs) Handles ntxtAdr.ValueChanged
         Dim str As String
         Dim iNo As Integer = Convert.ToInt32(ntxtAdr.Value)
-        str = DezToByte2(Val(iNo))
+        str = DezToByte2(iNo)
         str = str & " "
         Dim lblString As String = lblHeader.Text
         Mid(lblString, 1, 3) = str
         lblHeader.Text = lblString
     End Sub
     Private Sub ntxtAnzahl_ValueChanged(sender As System.Object, e As System.EventArgs) Handles ntxtAnzahl.ValueChanged
-        Dim Wert As Integer = Convert.ToInt32(ntxtAnzahl.Value)
         BuildGridDataSend()
         Dim str As String
         Dim iAnz As Integer = Convert.ToInt32(ntxtAnzahl.Value)
-        str = DezToByte4(Val(iAnz))
+        str = DezToByte4(iAnz)
         str = str & " "
         Dim lblString As String = lblHeader.Text
         ' Only four characters are replaced, so the appended space is dropped; the count is the
@@ -565,7 +562,6 @@ Partial Public Class frmStart
 
         Dim duration As System.TimeSpan = Now - mStartTime
         Dim strs As String = duration.ToString()
-        Dim str As String = Mid(strs, 8, 8)
         ' Past 24 hours TimeSpan text gets a day prefix, so the first 8 characters are no longer
         ' hh:mm:ss.
         sblDauer.Text = Strings.Left(strs, 8)

@@ -14,10 +14,10 @@ Partial Public Class frmStart
             Exit Sub
         End If
 
-        ' Hex(20) gives "14", so the register count is 20 (0x0014), starting at register 0000 of
-        ' unit 01 with function 10.
-        TXD = TXD & Hex(20)
-        For i As Integer = 0 To 19
+        ' Hex(PARACOUNT) gives "14", so the register count is 20 (0x0014), starting at register
+        ' 0000 of unit 01 with function 10.
+        TXD = TXD & Hex(PARACOUNT)
+        For i As Integer = 0 To PARACOUNT - 1
             ' Rows 0 to 19 of column 1 are read, so the grid must hold at least 20 rows.
             Dim iDez As Integer = dgvParameter.Rows(i).Cells(1).Value
             ' Each value is sent as one four-digit hex word; zero and negative values are sent as
@@ -32,7 +32,7 @@ Partial Public Class frmStart
         txtTermSend.Text = txtTermSend.Text & ParamHex & vbCrLf
         MB_WriteRTU(TXD)
 
-        Dim Result As String = MB_DataRec(iErrCode, iCount)
+        MB_DataRec(iErrCode, iCount)
 
     End Sub
 
@@ -174,9 +174,6 @@ Partial Public Class frmStart
             MsgBox("Keine Verbindung", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        Dim Result As String
-        Dim ResInt As Integer
-
         Dim TXD As String
         ' The button text holds the state: "Servicemode aus" means service mode is currently on,
         ' so this branch writes 0 to register 003C.
@@ -208,10 +205,6 @@ Partial Public Class frmStart
             chkRelais5.Enabled = True
             chkRelais6.Enabled = True
         End If
-        ' The display and controls are switched before this reply is looked at, whatever the unit
-        ' answers.
-        Result = Mid(lblReceive_Direct.Text, 7, 4)
-        ResInt = Val(Result)
     End Sub
 
     Private Sub btnSetOutMask_Click(sender As Object, e As EventArgs) Handles btnSetOutMask.Click
@@ -264,7 +257,6 @@ Partial Public Class frmStart
 
     Private Sub btnWriteNominal_Click(sender As Object, e As EventArgs) Handles btnWriteNominal.Click
         Dim Result As String
-        Dim ResInt As Integer
 
         Dim Soll1 As Int16 = udSoll1.Value
         Dim Soll2 As Int16 = udSoll2.Value
@@ -290,8 +282,6 @@ Partial Public Class frmStart
             MB_SchreibLes(TXD)
 
             Result = lblReceive_Direct.Text
-            ResInt = 0
-            Result = lblReceive_Direct.Text
 
             If Len(Result) < 8 Then Exit Sub
         Catch ex As Exception
@@ -313,7 +303,6 @@ Partial Public Class frmStart
         End If
         LogFileOpen()
         timLogbuch.Enabled = True
-        Dim Txd As String = "Zeit;"
     End Sub
 
     Private Sub LogFileClose()

@@ -85,8 +85,6 @@ Module modConversions
                 HexToCsv = HexToCsv & Str(lWert) & ";"
             Next
 
-            HexToCsv = HexToCsv
-
     End Function
 
     Public Function HexToBin(ByVal Wort As String) As String

@@ -20,7 +20,7 @@ Module modModbusCommon
         MB_Check = 0
 
         ' CRC zu Chaine addieren und senden
-        Sum = CalcCRC((Data))
+        Sum = CalcCRC(Data)
         Temp = Data + Sum
         MB_BytesSend(Temp)
 
@@ -40,13 +40,11 @@ Module modModbusCommon
     Sub MB_BytesSend(Data As String)
         Dim ByteOut() As Byte
         Dim HexNumber As String
-        Dim Temp As String
         Dim l As Integer
         Dim i As Integer
 
         l = Len(Data) / 2
         ReDim ByteOut(l - 1)
-        Temp = ""
         Try
             ' Stale bytes are discarded so an old reply is not read as the answer to this frame.
             frmStart.Comm1.DiscardInBuffer()
@@ -54,9 +52,6 @@ Module modModbusCommon
             For i = 1 To l
                 HexNumber = "&H" & Mid(Data, 2 * i - 1, 2) ' Für jedes Byte Hexzahl festleben
                 ByteOut(i - 1) = Val(HexNumber) ' in Byte umrechnen
-
-                Temp = Temp & Chr(HexNumber) ' Ascii zu RS232-Kette addieren
-
             Next
 
             frmStart.txtTermSend.Text += Data + vbCrLf
@@ -69,13 +64,11 @@ Module modModbusCommon
 
     Public Function MB_DataRec(ByRef Fehl As Integer, anzahl As Integer) As String
         Dim x As Long
-        Dim StartTime As Single
         Dim Data As String
 
         Dim CRCRek As String
 
         Try
-            StartTime = DateAndTime.Timer ' Zeit des Timeouts starten
             Fehl = 1
             anzahl = 0
             MB_DataRec = ""
